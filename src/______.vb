@@ -91,8 +91,8 @@ Public Class 更新程式畫面
         安裝完成框.Top = 0
         安裝失敗框.Left = 0
         安裝失敗框.Top = 0
-        ' Step 4, set by 開始安裝_Click, matches no branch here. That handler sets panel visibility
-        ' itself.
+        ' Step 3, set by 開始安裝_Click, shows the running update. That handler shows the done panel
+        ' itself once the copy has ended.
         If 安裝序 = 1 Then
             安裝位置框.Visible = True
             確認安裝框.Visible = False
@@ -122,8 +122,8 @@ Public Class 更新程式畫面
         If 安裝序 = 3 Then
             安裝位置框.Visible = False
             確認安裝框.Visible = False
-            正在安裝框.Visible = False
-            安裝完成框.Visible = True
+            正在安裝框.Visible = True
+            安裝完成框.Visible = False
             上一步.Enabled = True
             上一步.Visible = False
             下一步.Visible = False

@@ -13,6 +13,26 @@ Module Wizard
         Return form
     End Function
 
+    ' Answers the next modal window (a MsgBox or the folder dialog) from inside its modal loop;
+    ' the list returned holds the title of each window answered.
+    Function Answer(ByVal 回答 As DialogResult) As List(Of String)
+        Dim 已答 As New List(Of String)
+        Dim 計時器 As New Timer With {.Interval = 50}
+        AddHandler 計時器.Tick,
+            Sub()
+                For Each 視窗 As Form In Application.OpenForms
+                    If 視窗.Modal Then
+                        計時器.Stop()
+                        已答.Add(視窗.Text)
+                        視窗.DialogResult = 回答
+                        Exit For
+                    End If
+                Next
+            End Sub
+        計時器.Start()
+        Return 已答
+    End Function
+
     ' Sets the registry value that the form reads at load, runs the body, and puts back what was there.
     Sub WithProgramPath(ByVal 路徑 As String, ByVal body As Action)
         Dim 原值 As Object = Registry.GetValue(登錄機碼, "ProgramPath", Nothing)
