@@ -4,9 +4,8 @@ Public Class ShortcutTests
     ' Points the Desktop folder (Mono reads XDG_DESKTOP_DIR) and the current folder, where the empty
     ' Start-menu path leads, at a new temporary folder, then puts both back.
     Private Shared Sub InTempFolders(ByVal body As Action(Of String, String))
-        Dim 資料夾 As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim 資料夾 As String = NewFolder()
         Dim 桌面 As String = Path.Combine(資料夾, "Desktop")
-        Directory.CreateDirectory(資料夾)
         Dim 原桌面 As String = Environment.GetEnvironmentVariable("XDG_DESKTOP_DIR")
         Dim 原目錄 As String = Directory.GetCurrentDirectory()
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", 桌面)

@@ -4,9 +4,10 @@ Imports System.Reflection
 Public Class UpdateTests
     Const 主程式檔名 As String = "帳務小管家Emy.exe"
 
-    Private Shared Function NewFolder() As String
-        Dim 資料夾 As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(資料夾)
+    ' A new folder that holds the main program file, as an installed program's folder does.
+    Private Shared Function NewProgramFolder() As String
+        Dim 資料夾 As String = NewFolder()
+        File.WriteAllText(Path.Combine(資料夾, 主程式檔名), "old")
         Return 資料夾
     End Function
 
@@ -19,8 +20,7 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub UpdateWritesPayloadAndStampsDates()
-        Dim 資料夾 As String = NewFolder()
-        File.WriteAllText(Path.Combine(資料夾, 主程式檔名), "old")
+        Dim 資料夾 As String = NewProgramFolder()
         File.WriteAllText(Path.Combine(資料夾, "dao.dll"), "dao")
         Dim 載入前 As Date = Now.AddSeconds(-1)
         Using form = Open()
@@ -59,8 +59,7 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub UpdateKeepsExistingData()
-        Dim 資料夾 As String = NewFolder()
-        File.WriteAllText(Path.Combine(資料夾, 主程式檔名), "old")
+        Dim 資料夾 As String = NewProgramFolder()
         File.WriteAllText(Path.Combine(資料夾, "MyMoneyData.sdb"), "data")
         Using form = Open()
             ToConfirm(form, 資料夾)

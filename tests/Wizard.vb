@@ -1,3 +1,4 @@
+Imports System.IO
 Imports Microsoft.Win32
 
 ' The form is shown from one thread at a time.
@@ -11,6 +12,12 @@ Module Wizard
         Dim form As New 更新程式畫面()
         form.Show()
         Return form
+    End Function
+
+    Function NewFolder() As String
+        Dim 資料夾 As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(資料夾)
+        Return 資料夾
     End Function
 
     ' Answers the next modal window (a MsgBox or the folder dialog) from inside its modal loop;
