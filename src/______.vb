@@ -215,18 +215,18 @@ Public Class 更新程式畫面
                     If StrRight(UCase(resName), 4) = ".JPG" Or StrRight(UCase(resName), 4) = ".PNG" Then
                         ' JPG and PNG resources go to the Image subfolder. UCase makes the
                         ' extension check case-insensitive.
-                        Using resFile As FileStream = File.Create(Trim(TmpImage資料夾) & resName)
+                        Using resFile As FileStream = File.Create(Trim(TmpImage資料夾) & MyFilename)
                             resFilestream.CopyTo(resFile)
                         End Using
                     Else
                         If StrRight(UCase(resName), 4) = ".SDB" Then
                             If Not Tmp存在 Then
-                                Using resFile As FileStream = File.Create(Trim(儲存路徑) & resName)
+                                Using resFile As FileStream = File.Create(Trim(儲存路徑) & MyFilename)
                                     resFilestream.CopyTo(resFile)
                                 End Using
                             End If
                         Else
-                            Using resFile As FileStream = File.Create(Trim(儲存路徑) & resName)
+                            Using resFile As FileStream = File.Create(Trim(儲存路徑) & MyFilename)
                                 resFilestream.CopyTo(resFile)
                             End Using
                         End If

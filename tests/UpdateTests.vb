@@ -36,7 +36,9 @@ Public Class UpdateTests
             Dim 檔案數 As Integer = 0
             For Each 名稱 As String In 程式.GetManifestResourceNames()
                 If 名稱.EndsWith(".resources") Then Continue For
-                Dim 目的 As String = If(名稱.EndsWith(".png"), Path.Combine(資料夾, "Image", 名稱), Path.Combine(資料夾, 名稱))
+                ' A resource is named "App.<file name>"; the file takes the name after the first dot.
+                Dim 檔名 As String = 名稱.Substring(名稱.IndexOf(".") + 1)
+                Dim 目的 As String = If(名稱.EndsWith(".png"), Path.Combine(資料夾, "Image", 檔名), Path.Combine(資料夾, 檔名))
                 Using 來源 = 程式.GetManifestResourceStream(名稱), 內容 As New MemoryStream()
                     來源.CopyTo(內容)
                     Assert.Equal(內容.ToArray(), File.ReadAllBytes(目的))
