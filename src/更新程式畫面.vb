@@ -17,7 +17,7 @@ Public Class 更新程式畫面
     ''' program is stamped with the load time. Str puts a space before each number, so Str(9) is "
     ''' 9".
     ''' </summary>
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 更新程式畫面_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim 程式執行路徑 As String, 完成時間 As Date
         完成時間 = Now
         Dim 現在年 As Integer = Year(完成時間)  ' 取得現在年份。
@@ -381,7 +381,7 @@ errHandler:
         End If
     End Sub
 
-    Private Sub 安裝程式畫面_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub 更新程式畫面_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Dim Msg_MSG As MsgBoxStyle = MsgBoxStyle.YesNo
         ' KeyPreview is True, so Escape reaches the form whichever control has focus.
         If e.KeyCode = Keys.Escape Then
