@@ -5,9 +5,7 @@ Public Class 更新程式畫面
     Dim 主程式檔名 As String = "帳務小管家Emy.exe"
     Dim 安裝序, 複製檔案數 As Integer
     Private Sub 取消_Click(sender As Object, e As EventArgs) Handles 取消.Click
-        Dim Msg_MSG As MsgBoxStyle = MsgBoxStyle.YesNo
-        Msg_MSG = MsgBox("您的安裝尚未完成，您確定要結束安裝程式嗎?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Trim(主程式名稱) & " 安裝程式")
-        If Msg_MSG = vbYes Then
+        If MsgBox("您的安裝尚未完成，您確定要結束安裝程式嗎?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Trim(主程式名稱) & " 安裝程式") = vbYes Then
             Me.Close()
             End
         End If
@@ -60,7 +58,7 @@ Public Class 更新程式畫面
         ' test existence; 開始安裝_Click does that.
         If 安裝序 = 1 Then
             Try
-                Dim tmp1 As String = Path.GetFullPath(安裝位置.Text)
+                Path.GetFullPath(安裝位置.Text)
             Catch ex As Exception
                 MsgBox("不正確的安裝路徑或安裝路徑不合法!", MsgBoxStyle.Critical)
                 Exit Sub
@@ -107,7 +105,7 @@ Public Class 更新程式畫面
         End If
         If 安裝序 = 2 Then
             安裝清單.Text = ""
-            安裝清單.Text = 安裝清單.Text & "程式更新目的資料夾:" & Chr(13) & Chr(10) & "   " & Trim(安裝位置.Text) & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            安裝清單.Text = 安裝清單.Text & "程式更新目的資料夾:" & vbCrLf & "   " & Trim(安裝位置.Text) & vbCrLf & vbCrLf
             安裝位置框.Visible = False
             確認安裝框.Visible = True
             正在安裝框.Visible = False
@@ -158,8 +156,6 @@ Public Class 更新程式畫面
         執行路徑儲存 = Trim(安裝位置.Text)
         If Module1.StrRight(執行路徑儲存, 1) <> "\" Then
             執行路徑儲存 = 執行路徑儲存 & "\"
-        Else
-            執行路徑儲存 = 執行路徑儲存
         End If
         安裝位置顯示.Text = Trim(執行路徑儲存)
         進度條.Minimum = 0
@@ -382,11 +378,9 @@ errHandler:
     End Sub
 
     Private Sub 更新程式畫面_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        Dim Msg_MSG As MsgBoxStyle = MsgBoxStyle.YesNo
         ' KeyPreview is True, so Escape reaches the form whichever control has focus.
         If e.KeyCode = Keys.Escape Then
-            Msg_MSG = MsgBox("您的安裝尚未完成，您確定要結束安裝程式嗎?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Trim(主程式名稱) & " 安裝程式")
-            If Msg_MSG = vbYes Then
+            If MsgBox("您的安裝尚未完成，您確定要結束安裝程式嗎?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Trim(主程式名稱) & " 安裝程式") = vbYes Then
                 Me.Close()
                 End
             End If
@@ -400,9 +394,7 @@ errHandler:
     End Sub
 
     Private Sub 起始取消_Click(sender As Object, e As EventArgs) Handles 起始取消.Click
-        Dim Msg_MSG As MsgBoxStyle = MsgBoxStyle.YesNo
-        Msg_MSG = MsgBox("您的安裝尚未完成，您確定要結束安裝程式嗎?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Trim(主程式名稱) & " 安裝程式")
-        If Msg_MSG = vbYes Then
+        If MsgBox("您的安裝尚未完成，您確定要結束安裝程式嗎?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Trim(主程式名稱) & " 安裝程式") = vbYes Then
             Me.Close()
             End
         End If
